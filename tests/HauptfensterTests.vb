@@ -95,8 +95,9 @@ Public Class HauptfensterTests
         haupt.C10.PerformClick()
         Assert.Equal("0", haupt.TextBox1.Text)
         Assert.Equal(0.0, Einstellungen.Wert1)
-        Tippe("=")
-        Assert.Equal("0", haupt.TextBox1.Text)
+        ' C leaves no sign behind, so "=" computes nothing until a sign is pressed again.
+        Tippe("7=")
+        Assert.Equal("07", haupt.TextBox1.Text)
     End Sub
 
     <Fact>
