@@ -37,7 +37,7 @@ Public Class Mein_Super_Taschenrechner
             MsgBox("Bitte zuerst Berechnungen eingeben bevor du auf = klickst!", MsgBoxStyle.Exclamation, "Fehlermeldung")
             Exit Sub
         End Try
-        ' If Operatoren holds none of the four signs, nothing is computed and no history line is
+        ' If Operatoren holds none of the five signs, nothing is computed and no history line is
         ' added. This block is outside the Try, so any exception from the arithmetic is not caught
         ' here.
         If My.Settings.Operatoren = "+" Then
@@ -59,6 +59,11 @@ Public Class Mein_Super_Taschenrechner
             TextBox1.Text = My.Settings.Wert1 / My.Settings.Wert2
             With My.Forms.Verlauf
                 .ListBox1.Items.Add(My.Settings.Wert1 & " / " & My.Settings.Wert2 & " = " & TextBox1.Text)
+            End With
+        ElseIf My.Settings.Operatoren = "^" Then
+            TextBox1.Text = Math.Pow(My.Settings.Wert1, My.Settings.Wert2)
+            With My.Forms.Verlauf
+                .ListBox1.Items.Add(My.Settings.Wert1 & " ^ " & My.Settings.Wert2 & " = " & TextBox1.Text)
             End With
         End If
     End Sub
@@ -266,11 +271,13 @@ Public Class Mein_Super_Taschenrechner
         If TextBox1.Text = "" Then
             MsgBox("Bitte irgend eine Zahl in der TextBox eingeben!", MsgBoxStyle.Exclamation, "Fehlermeldung")
         Else
-            ' Val never throws: text it cannot read gives 0. Example: "9" gives 3. A negative
-            ' value that is pasted in gives NaN, which is shown as text.
-            TextBox1.Text = Math.Pow(Val(TextBox1.Text), 0.5)
+            ' Val never throws: text it cannot read gives 0. Example: "9" gives 3. Val only reads
+            ' "." as the decimal point, so the comma is turned into one first. A negative value
+            ' that is pasted in gives NaN, which is shown as text.
+            Dim Eingabe As String = TextBox1.Text
+            TextBox1.Text = Math.Pow(Val(TextBox1.Text.Replace(",", ".")), 0.5)
             With My.Forms.Verlauf
-                .ListBox1.Items.Add(My.Settings.Wert1 & " ^ " & My.Settings.Wert2 & " = " & TextBox1.Text)
+                .ListBox1.Items.Add(ChrW(&H221A) & Eingabe & " = " & TextBox1.Text)
             End With
         End If
     End Sub
@@ -283,9 +290,10 @@ Public Class Mein_Super_Taschenrechner
             Else
                 ' The text is converted to a number on each side of the multiplication. Letters
                 ' throw, and the Catch below handles that. Example: "3" gives 9.
+                Dim Eingabe As String = TextBox1.Text
                 TextBox1.Text = TextBox1.Text * TextBox1.Text
                 With My.Forms.Verlauf
-                    .ListBox1.Items.Add(My.Settings.Wert1 & " x" & ChrW(&HB2) & " " & My.Settings.Wert2 & " = " & TextBox1.Text)
+                    .ListBox1.Items.Add(Eingabe & ChrW(&HB2) & " = " & TextBox1.Text)
                 End With
             End If
         Catch xquadrat As Exception ' Das ist für allen die nicht zahlen eingeben wie buchstaben usw.
@@ -301,9 +309,10 @@ Public Class Mein_Super_Taschenrechner
                 MsgBox("Bitte irgend eine Zahl in der TextBox eingeben!", MsgBoxStyle.Exclamation, "Fehlermeldung")
             Else
                 ' Example: "2" gives 8.
+                Dim Eingabe As String = TextBox1.Text
                 TextBox1.Text = TextBox1.Text * TextBox1.Text * TextBox1.Text
                 With My.Forms.Verlauf
-                    .ListBox1.Items.Add(My.Settings.Wert1 & " x" & ChrW(&HB3) & " " & My.Settings.Wert2 & " = " & TextBox1.Text)
+                    .ListBox1.Items.Add(Eingabe & ChrW(&HB3) & " = " & TextBox1.Text)
                 End With
             End If
         Catch xhoch3XpotenzX As Exception ' Das ist für allen die nicht zahlen eingeben wie buchstaben usw.
@@ -318,11 +327,11 @@ Public Class Mein_Super_Taschenrechner
             If TextBox1.Text = "" Then
                 MsgBox("Bitte irgend eine Zahl in der TextBox eingeben!", MsgBoxStyle.Exclamation, "Fehlermeldung")
             Else
-                ' The same value is used as both base and exponent. Example: "3" gives 27.
-                TextBox1.Text = Math.Pow(TextBox1.Text, TextBox1.Text)
-                With My.Forms.Verlauf
-                    .ListBox1.Items.Add(My.Settings.Wert1 & " x" & "^y " & My.Settings.Wert2 & " = " & TextBox1.Text)
-                End With
+                ' The display is the base, stored like the first number of the other signs. The
+                ' exponent is typed next, and Ist_Click computes. Example: 3, x^y, 3, = gives 27.
+                My.Settings.Wert1 = TextBox1.Text
+                My.Settings.Operatoren = "^"
+                TextBox1.Clear()
             End If
         Catch xhoch3XpotenzX As Exception ' Das ist für allen die nicht zahlen eingeben wie buchstaben usw.
             MsgBox("Bitte nur Zahlen und Koma's eingeben ZB. 1,5 oder 9,75 usw...!", MsgBoxStyle.Critical, "Fehlermeldung")
@@ -426,13 +435,12 @@ Public Class Mein_Super_Taschenrechner
             My.Forms.Verlauf.Show()
             Öffnen_und_Schliessen_Verlauf.Text = "Verlauf:" & vbNewLine & "geschlossen"
             Verlauf__An_Aus.Text = "Verlauf = Aus"
-            ' A closed form is disposed, and My.Forms.Verlauf then hands back a new instance.
-            ' History lines added before the close are not carried over.
-            My.Forms.Verlauf.Close()
+            ' Hide keeps the instance, so its history lines are shown again when it opens.
+            My.Forms.Verlauf.Hide()
         Else
             Öffnen_und_Schliessen_Verlauf.Text = "Verlauf:" & vbNewLine & "geschlossen"
             Verlauf__An_Aus.Text = "Verlauf = Aus"
-            My.Forms.Verlauf.Close()
+            My.Forms.Verlauf.Hide()
             Öffnen_und_Schliessen_Verlauf.Text = "Verlauf:" & vbNewLine & "geöffnet"
             Verlauf__An_Aus.Text = "Verlauf = An"
             My.Forms.Verlauf.Show()
@@ -481,7 +489,7 @@ Public Class Mein_Super_Taschenrechner
         Try
             Öffnen_und_Schliessen_Verlauf.Text = "Verlauf:" & vbNewLine & "geschlossen"
             Verlauf__An_Aus.Text = "Verlauf = Aus"
-            My.Forms.Verlauf.Close()
+            My.Forms.Verlauf.Hide()
             Öffnen_und_Schliessen_Prozent.Text = "Prozent:" & vbNewLine & "geschlossen"
             ProzentSchließen.Text = "Prozent = Aus"
             My.Forms.Prozent.Close()

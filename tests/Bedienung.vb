@@ -24,7 +24,7 @@ Friend Module Bedienung
         Return haupt
     End Function
 
-    ''' <summary>Presses the main window's keys, one character a key: digits, ",", "+", "-", "*", "/", "=".</summary>
+    ''' <summary>Presses the main window's keys, one character a key: digits, ",", "+", "-", "*", "/", "^", "=".</summary>
     Friend Sub Tippe(ByVal tasten As String)
         Dim haupt = Fenster.Mein_Super_Taschenrechner
         For Each taste As Char In tasten
@@ -35,6 +35,7 @@ Friend Module Bedienung
                 Case "*"c : haupt.Mahl.PerformClick()
                 Case "/"c : haupt.Geteilt.PerformClick()
                 Case "="c : haupt.Ist.PerformClick()
+                Case "^"c : haupt.Button12.PerformClick()
                 Case Else : CType(haupt.Controls("Button" & taste), Button).PerformClick()
             End Select
         Next

@@ -58,15 +58,21 @@ Public Class HauptfensterTests
     <Fact>
     Public Sub Funktionstasten_rechnen_mit_der_angezeigten_Zahl()
         Dim haupt = Hauptfenster()
+        ' An earlier calculation leaves its numbers stored; the history lines must not show them.
+        Tippe("5+4=")
         Fenster.Verlauf.ListBox1.Items.Clear()
         Dim ergebnisse As New List(Of String)
-        For Each fall In {Tuple.Create("9", haupt.Button13), Tuple.Create("3", haupt.Button11), Tuple.Create("2", haupt.Button10), Tuple.Create("3", haupt.Button12)}
+        For Each fall In {Tuple.Create("9", haupt.Button13), Tuple.Create("2,25", haupt.Button13), Tuple.Create("3", haupt.Button11), Tuple.Create("2", haupt.Button10)}
             haupt.TextBox1.Text = fall.Item1
             fall.Item2.PerformClick()
             ergebnisse.Add(haupt.TextBox1.Text)
         Next
-        Assert.Equal({"3", "9", "8", "27"}, ergebnisse)
-        Assert.Equal(4, Fenster.Verlauf.ListBox1.Items.Count)
+        ' x^y takes its exponent after the key, like the other signs.
+        haupt.TextBox1.Clear()
+        Tippe("3^2=")
+        ergebnisse.Add(haupt.TextBox1.Text)
+        Assert.Equal({"3", "1,5", "9", "8", "9"}, ergebnisse)
+        Assert.Equal({ChrW(&H221A) & "9 = 3", ChrW(&H221A) & "2,25 = 1,5", "3" & ChrW(&HB2) & " = 9", "2" & ChrW(&HB3) & " = 8", "3 ^ 2 = 9"}, Fenster.Verlauf.ListBox1.Items.Cast(Of String)())
     End Sub
 
     <Fact>

@@ -4,15 +4,22 @@ Public Class SeitenfensterTests
     <Fact>
     Public Sub Verlauf_oeffnet_zeigt_neue_Ergebnisse_und_schliesst()
         Dim haupt = Hauptfenster()
+        ' Computed while the window is closed, and kept for when it opens.
+        Tippe("6*7=")
         haupt.Verlauf__An_Aus.PerformClick()
         Assert.Equal("Verlauf:" & vbCrLf & "geöffnet|Verlauf = An", haupt.Öffnen_und_Schliessen_Verlauf.Text & "|" & haupt.Verlauf__An_Aus.Text)
         Dim verlauf = Fenster.Verlauf
         Assert.True(verlauf.Visible)
-        Tippe("6*7=")
-        Assert.Contains("6 * 7 = 42", verlauf.ListBox1.Items.Cast(Of String)())
+        haupt.TextBox1.Clear()
+        Tippe("1+1=")
+        Assert.Equal({"6 * 7 = 42", "1 + 1 = 2"}, verlauf.ListBox1.Items.Cast(Of String)().Skip(verlauf.ListBox1.Items.Count - 2))
         haupt.Verlauf__An_Aus.PerformClick()
         Assert.Equal("Verlauf:" & vbCrLf & "geschlossen|Verlauf = Aus", haupt.Öffnen_und_Schliessen_Verlauf.Text & "|" & haupt.Verlauf__An_Aus.Text)
         Assert.False(verlauf.Visible)
+        ' Opened again, it still holds the history.
+        haupt.Verlauf__An_Aus.PerformClick()
+        Assert.Contains("6 * 7 = 42", Fenster.Verlauf.ListBox1.Items.Cast(Of String)())
+        haupt.Verlauf__An_Aus.PerformClick()
     End Sub
 
     <Fact>
