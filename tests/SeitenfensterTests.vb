@@ -4,6 +4,7 @@ Public Class SeitenfensterTests
     <Fact>
     Public Sub Verlauf_oeffnet_zeigt_neue_Ergebnisse_und_schliesst()
         Dim haupt = Hauptfenster()
+        Fenster.Verlauf.ListBox1.Items.Clear()
         ' Computed while the window is closed, and kept for when it opens.
         Tippe("6*7=")
         haupt.Verlauf__An_Aus.PerformClick()
@@ -12,7 +13,7 @@ Public Class SeitenfensterTests
         Assert.True(verlauf.Visible)
         haupt.TextBox1.Clear()
         Tippe("1+1=")
-        Assert.Equal({"6 * 7 = 42", "1 + 1 = 2"}, verlauf.ListBox1.Items.Cast(Of String)().Skip(verlauf.ListBox1.Items.Count - 2))
+        Assert.Equal({"6 * 7 = 42", "1 + 1 = 2"}, verlauf.ListBox1.Items.Cast(Of String)())
         haupt.Verlauf__An_Aus.PerformClick()
         Assert.Equal("Verlauf:" & vbCrLf & "geschlossen|Verlauf = Aus", haupt.Öffnen_und_Schliessen_Verlauf.Text & "|" & haupt.Verlauf__An_Aus.Text)
         Assert.False(verlauf.Visible)
