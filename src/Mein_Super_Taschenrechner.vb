@@ -16,12 +16,13 @@ Public Class Mein_Super_Taschenrechner
 
     Protected Overrides ReadOnly Property CreateParams() As System.Windows.Forms.CreateParams
         Get
+            ' CS_NOCLOSE disables the title bar close button, as in the small calculator. The bit
+            ' is OR-ed in so the styles from the base class are kept. CreateParams is only read
+            ' when the window handle is created, so changing it later has no effect on a window
+            ' that already exists.
+            Const CS_NOCLOSE As Int32 = &H200
             Dim ParamsSPT As CreateParams = MyBase.CreateParams
-            ' Adds one class style bit to the window class created for this form. The value is
-            ' OR-ed in so the styles from the base class are kept. CreateParams is only read when
-            ' the window handle is created, so changing it later has no effect on a window that
-            ' already exists.
-            ParamsSPT.ClassStyle = ParamsSPT.ClassStyle Or 512
+            ParamsSPT.ClassStyle = ParamsSPT.ClassStyle Or CS_NOCLOSE
             Return ParamsSPT
         End Get
     End Property
