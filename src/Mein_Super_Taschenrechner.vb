@@ -380,20 +380,8 @@ Public Class Mein_Super_Taschenrechner
     ''' either form if needed, without showing it.
     ''' </summary>
     Private Sub MeinSuperTaschenrechner_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.LocationChanged
-        Dim Kordinaten_X As Integer
-        Dim Kordinaten_Y As Integer
-        Kordinaten_X = Location.X
-        Kordinaten_Y = Location.Y
-        Kordinaten_X = Kordinaten_X + 315
-        Kordinaten_Y = Kordinaten_Y + 0
-        My.Forms.Verlauf.Location = New Point(Kordinaten_X, Kordinaten_Y)
-        Dim Kordinaten_A As Integer
-        Dim Kordinaten_B As Integer
-        Kordinaten_A = Location.X
-        Kordinaten_B = Location.Y
-        Kordinaten_A = Kordinaten_A + 0
-        Kordinaten_B = Kordinaten_B + 445
-        My.Forms.Prozent.Location = New Point(Kordinaten_A, Kordinaten_B)
+        My.Forms.Verlauf.Location = New Point(Location.X + 315, Location.Y)
+        My.Forms.Prozent.Location = New Point(Location.X, Location.Y + 445)
     End Sub
 
     Private Sub Prozent00_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prozent00.Click
