@@ -64,9 +64,6 @@ Public Class Mein_kleiner_Taschenrechner
         ' WaitToComplete lets the click finish before the windows switch.
         My.Computer.Audio.Play(My.Resources.TASTE_klicken, AudioPlayMode.WaitToComplete)
         Mein_Super_Taschenrechner.Show()
-        Try
-        Catch ex As Exception
-        End Try
         ' Hiding rather than closing keeps this instance and its field values.
         Me.Hide()
     End Sub
