@@ -1,9 +1,7 @@
 Imports System.Drawing
 Imports System
-Imports Microsoft.Win32
 Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
-Imports System.Security.Permissions
 ''' <summary>
 ''' Main calculator form. The first operand and the operator are stored in My.Settings (Wert1,
 ''' Operatoren) when an operator key is pressed. The second operand (Wert2) is taken from the
